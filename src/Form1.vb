@@ -2,7 +2,7 @@ Public Class Form1
 
     Private Const MAX_LENGTH As Integer = 500000
 
-    Private stTost As Boolean = False
+    Private useNameAsValue As Boolean = False
     Private nameList As New List(Of String)
     Private hashList As New List(Of String)
 
@@ -24,7 +24,7 @@ Public Class Form1
 
         ' The checkbox is read once here, so every builder in this run uses the same choice of
         ' name or value.
-        stTost = Start_Start_cbx.Checked
+        useNameAsValue = Start_Start_cbx.Checked
         out_tbx.Clear()
         ' ProcessInputToLists only appends, so both lists must be emptied here or the previous
         ' run's entries reappear. Index i in nameList pairs with index i in hashList.
@@ -71,7 +71,7 @@ Public Class Form1
             Dim build As New Text.StringBuilder
             build.AppendLine("Select Case PUT_PARAMETER_HERE")
             For i As Integer = 0 To nameList.Count - 1 Step 1
-                If (stTost) Then
+                If useNameAsValue Then
                     'Case TestValue
                     '    Return "TestValue"
                     build.AppendLine("Case " & nameList(i) & vbNewLine &
@@ -100,7 +100,7 @@ Public Class Form1
 
 
                 ' Every constant is typed As String, so even numeric values are written in quotes.
-                If (stTost) Then
+                If useNameAsValue Then
                     'Const TestValue As String = "TestValue"
                     build.AppendLine("Const " & nameList(i) & " As String = " & Chr(34) & nameList(i) & Chr(34))
                 Else
@@ -126,7 +126,7 @@ Public Class Form1
             For i As Integer = 0 To nameList.Count - 1 Step 1
 
 
-                If (stTost) Then
+                If useNameAsValue Then
                     'TestValue = TestValue
                     build.AppendLine(nameList(i) & " = " & nameList(i))
                 Else
@@ -157,7 +157,7 @@ Public Class Form1
                     elsePart = ""
                 End If
 
-                If (stTost) Then
+                If useNameAsValue Then
                     'If TestValue = "TestValue"
                     'ElseIf TestValue = "TestValue" (filler)
                     'Else (filler)
