@@ -6,7 +6,7 @@ Public Class Form1
     Private nameList As New List(Of String)
     Private hashList As New List(Of String)
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles gen_btn.Click
+    Private Sub gen_btn_Click(sender As Object, e As EventArgs) Handles gen_btn.Click
         'Validation
         If (input_tbx.Text <> "" AndAlso splt_tbx.Text <> "") AndAlso (input_tbx.Text.Contains(splt_tbx.Text)) Then
         Else
