@@ -70,7 +70,7 @@ Public Class Form1
 
             Dim build As New Text.StringBuilder
             build.AppendLine("Select Case PUT_PARAMETER_HERE")
-            For i As Integer = 0 To nameList.Count - 1 Step 1
+            For i As Integer = 0 To nameList.Count - 1
                 If useNameAsValue Then
                     'Case TestValue
                     '    Return "TestValue"
@@ -96,7 +96,7 @@ Public Class Form1
 
             Dim build As New Text.StringBuilder
             build.AppendLine("Private Structure PUT_NAME_HERE")
-            For i As Integer = 0 To nameList.Count - 1 Step 1
+            For i As Integer = 0 To nameList.Count - 1
 
 
                 ' Every constant is typed As String, so even numeric values are written in quotes.
@@ -123,7 +123,7 @@ Public Class Form1
 
             Dim build As New Text.StringBuilder
             build.AppendLine("Public Enum PUT_NAME_HERE")
-            For i As Integer = 0 To nameList.Count - 1 Step 1
+            For i As Integer = 0 To nameList.Count - 1
 
 
                 If useNameAsValue Then
@@ -150,7 +150,7 @@ Public Class Form1
             Dim build As New Text.StringBuilder
 
             Dim elsePart = "Else"
-            For i As Integer = 0 To nameList.Count - 1 Step 1
+            For i As Integer = 0 To nameList.Count - 1
                 ' Each entry ends with "Else" except the last, and the next "If" joins it into
                 ' "ElseIf". For A=1 and B=2 this gives If A = "1", ElseIf B = "2", Else, End If.
                 If i = nameList.Count - 1 Then
