@@ -45,20 +45,16 @@ Public Class Form1
 
     Private Sub ProcessInputToLists()
         Dim split As String = splt_tbx.Text
-        Dim cName As String
-        Dim cString As String
 
         For Each line As String In input_tbx.Lines
             ' Only the first character of the separator box splits the line, and spaces around it
             ' are kept, so "A = 1" gives "A " and " 1". Lines without it are skipped, and anything
             ' after a second separator is dropped.
-            Dim lns As String() = (line).Split(split)
-            If lns.Length < 2 Then Continue For
-            cName = lns(0)
-            cString = lns(1)
+            Dim parts As String() = line.Split(split)
+            If parts.Length < 2 Then Continue For
 
-            nameList.Add(cName)
-            hashList.Add(cString)
+            nameList.Add(parts(0))
+            hashList.Add(parts(1))
         Next
     End Sub
 
