@@ -71,12 +71,12 @@ Public Class Form1
                     'Case TestValue
                     '    Return "TestValue"
                     build.AppendLine("Case " & nameList(i) & vbNewLine &
-                                    "Return " & Chr(34) & nameList(i) & Chr(34))
+                                    "Return " & ControlChars.Quote & nameList(i) & ControlChars.Quote)
                 Else
                     'Case 9069
                     '    Return "TestValue"
                     build.AppendLine("Case " & hashList(i) & vbNewLine &
-                                    "Return " & Chr(34) & nameList(i) & Chr(34))
+                                    "Return " & ControlChars.Quote & nameList(i) & ControlChars.Quote)
                 End If
             Next
             build.AppendLine("End Select")
@@ -98,10 +98,10 @@ Public Class Form1
                 ' Every constant is typed As String, so even numeric values are written in quotes.
                 If useNameAsValue Then
                     'Const TestValue As String = "TestValue"
-                    build.AppendLine("Const " & nameList(i) & " As String = " & Chr(34) & nameList(i) & Chr(34))
+                    build.AppendLine("Const " & nameList(i) & " As String = " & ControlChars.Quote & nameList(i) & ControlChars.Quote)
                 Else
                     'Const TestValue As String = "9069"
-                    build.AppendLine("Const " & nameList(i) & " As String = " & Chr(34) & hashList(i) & Chr(34))
+                    build.AppendLine("Const " & nameList(i) & " As String = " & ControlChars.Quote & hashList(i) & ControlChars.Quote)
                 End If
 
 
@@ -158,14 +158,14 @@ Public Class Form1
                     'ElseIf TestValue = "TestValue" (filler)
                     'Else (filler)
                     'End If
-                    build.Append("If " & nameList(i) & " = " & Chr(34) & nameList(i) & Chr(34) & vbNewLine &
+                    build.Append("If " & nameList(i) & " = " & ControlChars.Quote & nameList(i) & ControlChars.Quote & vbNewLine &
                                     elsePart)
                 Else
                     'If TestValue = "9069"
                     'ElseIf TestValue = "9069" (filler)
                     'Else (filler)
                     'End If
-                    build.Append("If " & nameList(i) & " = " & Chr(34) & hashList(i) & Chr(34) & vbNewLine &
+                    build.Append("If " & nameList(i) & " = " & ControlChars.Quote & hashList(i) & ControlChars.Quote & vbNewLine &
                                    elsePart)
                 End If
 
